@@ -44,8 +44,6 @@ Partial Public Class mFrmMT2511
         Dim Xmlプリンター As String
     End Structure
 
-    Private Const C_Left_E As Integer = 142 + 193
-    Private Const C_Left_F As Integer = 377 + 193
 
 #Region " 画面項目ｾｯﾄ処理 "
     '********************************************************************
