@@ -62,6 +62,8 @@ Partial Public Class mFrmMT2511
     ''' "売上 集計" becomes "売上集計".
     ''' </summary>
     Private Sub FrmMT2511_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        ' Mono raises Shown even when Load has already closed the form (screen definition error).
+        If Me.IsDisposed Then Exit Sub
 
         '起動時設定
         Me.Text = gstrPGMID & Replace(Replace(gHeaderTitle, "　", ""), " ", "")

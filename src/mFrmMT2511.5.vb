@@ -281,8 +281,9 @@ Partial Public Class mFrmMT2511
         mstrXml画面定義_File = gstrAPL_PATH & mstr画面定義_File
         ' The definition file is read as Shift_JIS. A file saved in another encoding still loads,
         ' but its Japanese captions come through garbled rather than raising an error.
-        Dim sr As New System.IO.StreamReader(mstrXml画面定義_File, Shift_JIS)
+        Dim sr As System.IO.StreamReader = Nothing
         Try
+            sr = New System.IO.StreamReader(mstrXml画面定義_File, Shift_JIS)
             ' Any exception here goes to the Catch below. That covers malformed XML and also
             ' errors thrown while converting the loaded definition, such as a comma list with too
             ' few values. In every such case the form shows the message and closes.
@@ -301,7 +302,7 @@ Partial Public Class mFrmMT2511
             End With
             ' On the failure path the reader may already have been closed at 281. Closing a
             ' StreamReader a second time has no effect.
-            sr.Close()
+            If sr IsNot Nothing Then sr.Close()
             Me.Close()
         End Try
     End Sub

@@ -25,12 +25,12 @@ Namespace cntHaedPanel
         Protected Overrides Sub OnResize(ByVal e As EventArgs)
             MyBase.OnResize(e)
             Dim intH As Integer = Height \ 3
-            mlblName(1).SetBounds(8, 4, 300, intH)
-            mlblName(2).SetBounds(Width - 208, 4, 200, intH)
-            mlblName(0).SetBounds(8, 4 + intH, Width - 16, intH)
-            Dim intX() As Integer = {0, 0, 0, 8, 88, 148, 228, 288, 358, 428}
+            mlblName(1).SetBounds(8, 8, 260, intH)
+            mlblName(2).SetBounds(Width - 158, 8, 150, intH)
+            mlblName(0).SetBounds(8, 8 + intH, Width - 16, intH)
+            Dim intX() As Integer = {0, 0, 0, 280, 350, 400, 470, 520, 580, 630}
             For i As Integer = 3 To 9
-                mlblName(i).SetBounds(intX(i), 4 + intH * 2, If(i = 9, Width - 436, 70), intH - 4)
+                mlblName(i).SetBounds(intX(i), 8, If(i = 9, Math.Max(Width - 790, 0), intX(i + 1) - intX(i)), intH)
             Next
         End Sub
 
