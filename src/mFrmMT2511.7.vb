@@ -153,6 +153,8 @@ Partial Public Class mFrmMT2511
                 ' staff data is reloaded and the whole screen is reset.
                 If intTag = 0 Then
                     CntHP.mcntHP_NAME(8) = Format(gFrmMs_Get.mlngOutCD, "####0")
+                    ' The lookup is over; without a store box losing focus nothing else clears the flag.
+                    mblnChk_Cancel = False
                     Call subTANTO_Get(True)
                     Call SelectNextControl(ActiveControl, True, True, True, True)
                     Call subFkey_Function()
