@@ -856,7 +856,7 @@ Partial Public Class mFrmMT2511
         ' Alt+PrintScreen above copies the active window, so this must run while this form is
         ' active, before frmPrint.ShowDialog. If the clipboard holds no bitmap nothing is saved
         ' and any earlier ScreenImage.bmp stays. Both paths are relative to the current directory.
-        If ido.GetDataPresent(System.Windows.Forms.DataFormats.Bitmap) Then
+        If ido IsNot Nothing AndAlso ido.GetDataPresent(System.Windows.Forms.DataFormats.Bitmap) Then
             Dim img As Bitmap = _
                 CType(ido.GetData(System.Windows.Forms.DataFormats.Bitmap), Bitmap)
             'ファイルに保存

@@ -423,6 +423,8 @@ Partial Class mFrmMT2511
         '
         'cbo店舗To
         '
+        ' Not editable: under Mono the text part of a 20-pixel editable combo loops forever scrolling to its caret.
+        Me.cbo店舗To.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cbo店舗To.Enabled = False
         Me.cbo店舗To.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cbo店舗To.FormattingEnabled = True
@@ -435,6 +437,8 @@ Partial Class mFrmMT2511
         '
         'cbo店舗From
         '
+        ' Not editable: under Mono the text part of a 20-pixel editable combo loops forever scrolling to its caret.
+        Me.cbo店舗From.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cbo店舗From.Enabled = False
         Me.cbo店舗From.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cbo店舗From.FormattingEnabled = True

@@ -63,15 +63,23 @@ Public Class mFrmRptPrint
     '機能      :１ページ分の印刷（タイトル・日付・見出し・明細）
     '**************************************************************************************
     Private Sub mdocPrint_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles mdocPrint.PrintPage
-        Dim intX() As Integer = {60, 80, 340, 440, 560}        '列の位置（0:店舗 2～4:数値は右端）
-        Dim sngY As Single = e.MarginBounds.Top
-        Dim sngLeft As Single = e.MarginBounds.Left
+        '即印字はポイント単位で描く（MonoのPostScript印刷では文字の位置がポイントで解釈されるため）
+        Dim sngK As Single = If(gintPrintType = 2, 0.72F, 1.0F)
+        Dim intX() As Integer = {60, 80, 340, 440, 560}        '列の位置（0:店舗 2～4:数値は右端、1/100インチ）
+        Dim sngY As Single = e.MarginBounds.Top * sngK
+        Dim sngLeft As Single = e.MarginBounds.Left * sngK
+        Dim sngRight As Single = e.MarginBounds.Right * sngK
+        Dim sngBottom As Single = e.MarginBounds.Bottom * sngK
         Dim fmtRight As New StringFormat With {.Alignment = StringAlignment.Far}
 
+        e.Graphics.PageUnit = If(gintPrintType = 2, GraphicsUnit.Point, GraphicsUnit.Display)
+        For i As Integer = 0 To 4
+            intX(i) = CInt(intX(i) * sngK)
+        Next
         Using fntTitle As New Font("ＭＳ ゴシック", 16, FontStyle.Bold), fntLine As New Font("ＭＳ ゴシック", 10)
             Dim sngH As Single = fntLine.GetHeight(e.Graphics) + 4
             e.Graphics.DrawString(gHeaderTitle, fntTitle, Brushes.Black, sngLeft, sngY)
-            e.Graphics.DrawString(mstrDate, fntLine, Brushes.Black, e.MarginBounds.Right, sngY, fmtRight)
+            e.Graphics.DrawString(mstrDate, fntLine, Brushes.Black, sngRight, sngY, fmtRight)
             sngY += fntTitle.GetHeight(e.Graphics) + 10
 
             With gudt帳票ヘッダー項目Data(1)
@@ -88,7 +96,7 @@ Public Class mFrmRptPrint
             e.Graphics.DrawLine(Pens.Black, sngLeft, sngY, sngLeft + intX(4), sngY)
             sngY += 4
 
-            Do While mintRow < gdtbMain.Rows.Count AndAlso sngY + sngH <= e.MarginBounds.Bottom
+            Do While mintRow < gdtbMain.Rows.Count AndAlso sngY + sngH <= sngBottom
                 Dim drwRow As DataRow = gdtbMain.Rows(mintRow)
                 e.Graphics.DrawString(Format(CInt(drwRow("TENPO")), "#0"), fntLine, Brushes.Black, sngLeft + intX(0), sngY, fmtRight)
                 e.Graphics.DrawString(CStr(drwRow("NAME")), fntLine, Brushes.Black, sngLeft + intX(1), sngY)

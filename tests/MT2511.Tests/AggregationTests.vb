@@ -60,7 +60,7 @@ Public Class AggregationTests
         Assert.Equal("5|南町店|7|11|6,300", fncRow(frm, 3))
         Assert.Equal("99999|全店舗合計|31|61|37,000", fncRow(frm, 4))
         Assert.False(fncFind(Of TextBox)(frm, "txtTENPO_05").Visible)
-        subClose(frm)
+        frm.Close()
     End Sub
 
     <Fact>
@@ -74,7 +74,7 @@ Public Class AggregationTests
         subFkey(frm, 12)
         Assert.Equal("エラーがあるため処理を中止しました", fncPanelMsg(frm))
         Assert.False(fncFind(Of TextBox)(frm, "txtTENPO_01").Visible)
-        subClose(frm)
+        frm.Close()
     End Sub
 
     <Fact>
@@ -99,7 +99,7 @@ Public Class AggregationTests
         Dim dts As New DataSet
         dts.ReadXml(fncDB_File(), XmlReadMode.ReadSchema)
         Assert.Equal(0D, CDec(dts.Tables("SYSTM").Rows(0)("PRICE8")))
-        subClose(frm)
+        frm.Close()
     End Sub
 
     <Fact>
@@ -114,7 +114,7 @@ Public Class AggregationTests
         Assert.Equal({"集計データの取得に失敗しました"}, mlstMsg.ToArray())
         Assert.False(fncFind(Of TextBox)(frm, "txtTENPO_01").Visible)
         Assert.False(fncKey(frm, 5).Enabled)
-        subClose(frm)
+        frm.Close()
     End Sub
 
 End Class

@@ -12,7 +12,7 @@ Public Class LoginTests
         Dim frm As mFrmMT2511 = fncOpen()
         Assert.Equal("1", fncHeader(frm, 8))
         Assert.Equal("山田　太郎", fncHeader(frm, 9))
-        subClose(frm)
+        frm.Close()
     End Sub
 
     <Fact>
@@ -26,7 +26,7 @@ Public Class LoginTests
         Assert.Equal({"パスワードが違います"}, mlstMsg.ToArray())
         Assert.Equal("2", fncHeader(frm, 8))
         Assert.Equal("佐藤　花子", fncHeader(frm, 9))
-        subClose(frm)
+        frm.Close()
     End Sub
 
     <Fact>
@@ -40,7 +40,7 @@ Public Class LoginTests
         Dim frm As mFrmMT2511 = fncOpen()
         Assert.Equal("担当者が登録されていません", strHeader)
         Assert.Equal("1", fncHeader(frm, 8))
-        subClose(frm)
+        frm.Close()
     End Sub
 
     <Fact>
@@ -53,7 +53,7 @@ Public Class LoginTests
         subFkey(frm, 13)
         Assert.Equal("佐藤　花子", fncHeader(frm, 9))
         Assert.Equal("0", fncFind(Of TextBox)(frm, "txt店舗From").Text)
-        subClose(frm)
+        frm.Close()
     End Sub
 
     <Fact>
@@ -76,7 +76,7 @@ Public Class LoginTests
         Assert.Equal({"1", "2", "3", "5", "12"}, strList.ToArray())
         Assert.Equal("5", txtTo.Text)
         Assert.Equal("南町店", fncFind(Of Label)(frm, "lbl店舗NmTo").Text)
-        subClose(frm)
+        frm.Close()
     End Sub
 
     <Fact>
@@ -97,7 +97,7 @@ Public Class LoginTests
         subFkey(frm, 17)
         Assert.Equal("＜＜ リアル店別売上状況　設定 ＞＞", strTitle)
         Assert.Empty(Application.OpenForms.OfType(Of FrmMT2511_設定)())
-        subClose(frm)
+        frm.Close()
     End Sub
 
 End Class

@@ -49,14 +49,6 @@ Public Module ScreenHelper
         Return frm
     End Function
 
-    '画面を隠しタイマーを止める（Monoでは幅の狭いコンボボックスを持つ画面の破棄が止まることがあるため）
-    Public Sub subClose(ByVal frm As Form)
-        For Each strTimer As String In {"Timer1", "Timer2"}
-            CType(frm.GetType().GetProperty(strTimer, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), Timer).Enabled = False
-        Next
-        frm.Hide()
-    End Sub
-
     Public Sub subPump(ByVal intMs As Integer)
         Dim sw As Stopwatch = Stopwatch.StartNew()
         Do While sw.ElapsedMilliseconds < intMs

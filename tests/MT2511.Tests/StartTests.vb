@@ -18,7 +18,7 @@ Public Class StartTests
         Assert.Equal("F1" & vbCrLf & "終了", fncKey(frm, 1).Text)
         Assert.True(fncKey(frm, 1).Enabled And fncKey(frm, 3).Enabled And fncKey(frm, 12).Enabled)
         Assert.False(fncKey(frm, 5).Enabled Or fncKey(frm, 6).Enabled Or fncKey(frm, 7).Enabled Or fncKey(frm, 8).Enabled)
-        subClose(frm)
+        frm.Close()
     End Sub
 
     <Fact>
@@ -47,7 +47,7 @@ Public Class StartTests
         Assert.Equal("F5 " & vbCrLf & "設定", fncKey(frm, 5).Text)
         subCall(frm, "OnKeyUp", New KeyEventArgs(Keys.ShiftKey))
         Assert.Equal("F1" & vbCrLf & "終了", fncKey(frm, 1).Text)
-        subClose(frm)
+        frm.Close()
     End Sub
 
     <Fact>
@@ -89,7 +89,7 @@ Public Class StartTests
         subCall(cbo, "OnSelectionChangeCommitted", EventArgs.Empty)
         Assert.Equal("12", txtFrom.Text)
         Assert.Equal("港店", fncFind(Of Label)(frm, "lbl店舗NmFrom").Text)
-        subClose(frm)
+        frm.Close()
     End Sub
 
     <Fact>
