@@ -153,8 +153,10 @@ Partial Public Class mFrmMT2511
                 ' staff data is reloaded and the whole screen is reset.
                 If intTag = 0 Then
                     CntHP.mcntHP_NAME(8) = Format(gFrmMs_Get.mlngOutCD, "####0")
-                    ' The lookup is over; without a store box losing focus nothing else clears the flag.
+                    ' The pick is a staff, not a store: clear both flags here, since a store box may
+                    ' lose focus only later (under Mono) or not at all, and would copy the staff in.
                     mblnChk_Cancel = False
+                    mintHomeFlag = 0
                     Call subTANTO_Get(True)
                     Call SelectNextControl(ActiveControl, True, True, True, True)
                     Call subFkey_Function()
