@@ -153,8 +153,9 @@ Partial Public Class mFrmMT2511
                 ' staff data is reloaded and the whole screen is reset.
                 If intTag = 0 Then
                     CntHP.mcntHP_NAME(8) = Format(gFrmMs_Get.mlngOutCD, "####0")
-                    ' The pick is a staff, not a store: clear both flags here, since a store box may
-                    ' lose focus only later (under Mono) or not at all, and would copy the staff in.
+                    ' Under Mono no control has focus yet when Shown asks for the staff at start, so no
+                    ' store box loses focus to clear these flags as on Windows: without this the check
+                    ' is skipped, and a later LostFocus copies the staff into a store box.
                     mblnChk_Cancel = False
                     mintHomeFlag = 0
                     Call subTANTO_Get(True)

@@ -5,7 +5,7 @@
 Namespace FrmMs_Get
 
     Public Class FrmMs_Get
-        Inherits System.Windows.Forms.Form
+        Inherits FrmModal
 
         Public mintInMaster As Integer
         Public mintInKaisya As Integer

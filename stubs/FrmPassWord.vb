@@ -5,7 +5,7 @@
 Namespace FrmPassWord
 
     Public Class FrmPassWord
-        Inherits System.Windows.Forms.Form
+        Inherits FrmModal
 
         Public mintPassWord As Integer
 

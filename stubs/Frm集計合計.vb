@@ -16,7 +16,7 @@ Namespace Frm集計合計
     End Structure
 
     Public Class Frm集計合計
-        Inherits System.Windows.Forms.Form
+        Inherits FrmModal
 
         Public gPara基本(30) As udtPara      '1:日付 3:店舗
         Public gPara取得(30) As udtPara      '1:確定売上 2:仮売上

@@ -60,6 +60,7 @@ Public Class LoginTests
     Public Sub 店舗でHomeキーを押すと店舗マスターから選べる()
         subSetup()
         Dim frm As mFrmMT2511 = fncOpen()
+        Dim txtFrom As TextBox = fncFind(Of TextBox)(frm, "txt店舗From")
         Dim txtTo As TextBox = fncFind(Of TextBox)(frm, "txt店舗To")
         Dim strList As New List(Of String)
         subAnswer(Sub(f As Form)
@@ -68,14 +69,20 @@ Public Class LoginTests
                       Next
                       fncPick(5)(f)
                   End Sub)
-        frm.ActiveControl = txtTo
+        txtTo.Focus()
         subCall(frm, "OnKeyDown", New KeyEventArgs(Keys.Home))
         subPump(300)
-        'Xvfbでは窓に入力フォーカスが無いため、選択後の項目離脱を起こす
-        subCall(txtTo, "OnLostFocus", EventArgs.Empty)
         Assert.Equal({"1", "2", "3", "5", "12"}, strList.ToArray())
         Assert.Equal("5", txtTo.Text)
         Assert.Equal("南町店", fncFind(Of Label)(frm, "lbl店舗NmTo").Text)
+
+        '選んだ後でフォーカスを移しても、もう一方の項目は変わらない
+        txtFrom.Focus()
+        frm.txt日付From.Focus()
+        subPump(300)
+        Assert.Equal("0", txtFrom.Text)
+        Assert.Equal("", fncFind(Of Label)(frm, "lbl店舗NmFrom").Text)
+        Assert.Equal("5", txtTo.Text)
         frm.Close()
     End Sub
 
