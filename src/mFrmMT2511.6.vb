@@ -758,6 +758,7 @@ Partial Public Class mFrmMT2511
                 gintPrintType = 1                                           '//一覧表
 
                 frmPrint.ShowDialog()                                       '//フォーム表示
+                frmPrint.Dispose()
                 frmPrint = Nothing
             Case 6
                 With gobjCommDB
@@ -771,6 +772,7 @@ Partial Public Class mFrmMT2511
                 Call subScreenImage_Get()                                   '画面メモリコピー
                 gintPrintType = 2
                 frmPrint.ShowDialog()                                       '//フォーム表示
+                frmPrint.Dispose()
                 frmPrint = Nothing
 
                 With gobjCommDB
@@ -794,6 +796,7 @@ Partial Public Class mFrmMT2511
                     Call subScreenImage_Get()                                   '画面メモリコピー
                     gintPrintType = 3
                     frmPrint.ShowDialog()                                       '//フォーム表示
+                    frmPrint.Dispose()
                     frmPrint = Nothing
 
                     With gobjCommDB
@@ -835,6 +838,7 @@ Partial Public Class mFrmMT2511
 
                 frmConst.Enabled = True
                 frmConst.ShowDialog()
+                frmConst.Dispose()
                 frmConst = Nothing
 
                 CntFP.cntsubFP_Disp(1)                                      '//再表示
@@ -867,6 +871,7 @@ Partial Public Class mFrmMT2511
                 'サーバーの場合
                 img.Save("LOCALUSER\" + gobjCommDB.gstrUSER_ID + "\ScreenImage.bmp", System.Drawing.Imaging.ImageFormat.Bmp)
             End If
+            img.Dispose()
         End If
 
     End Sub
