@@ -12,10 +12,12 @@ Public Class mFrmRptPrint
     Private WithEvents mdocPrint As New PrintDocument
     Private mintRow As Integer                      '印刷中の行
     Private mstrDate As String                      '日付
+    Private mfrmMain As mFrmMT2511                  '一覧表の画面
 
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
         mdocPrint.DocumentName = gHeaderTitle
-        mstrDate = Application.OpenForms.OfType(Of mFrmMT2511)().First().txt日付From.Text
+        mfrmMain = Application.OpenForms.OfType(Of mFrmMT2511)().Last()
+        mstrDate = mfrmMain.txt日付From.Text
         Select Case gintPrintType
             Case 1
                 Document = mdocPrint
@@ -29,6 +31,23 @@ Public Class mFrmRptPrint
                 Close()
         End Select
         MyBase.OnLoad(e)
+    End Sub
+
+    '閉じた後、一覧表の画面へフォーカスを戻す（Monoでは、OnLoadで閉じても（即印字・ＰＤＦ）表示処理が
+    'この画面へフォーカスを移すため、後から戻す。戻さないとキーが効かない）
+    Protected Overrides Sub OnFormClosed(ByVal e As FormClosedEventArgs)
+        MyBase.OnFormClosed(e)
+        mfrmMain.BeginInvoke(New MethodInvoker(AddressOf subFocus_Back))
+    End Sub
+
+    'フォーカスを持っていた項目へ戻す。その項目が隠れている時（F12で隠す店舗の選択）は、Windowsと同じく次の項目へ
+    '（MonoのSelectNextControlは画面が非アクティブだとフォーカスを移さないため、選んだ項目にFocusする）
+    Private Sub subFocus_Back()
+        Dim ctlFocus As Control = mfrmMain.ActiveControl
+        If ctlFocus IsNot Nothing AndAlso Not ctlFocus.Focus() Then
+            mfrmMain.SelectNextControl(ctlFocus, True, True, True, True)
+            mfrmMain.ActiveControl.Focus()
+        End If
     End Sub
 
     '**************************************************************************************

@@ -7,6 +7,7 @@ Public Class PrintTests
         subSetup()
         Dim frm As mFrmMT2511 = fncOpen()
         frm.txt日付From.Text = "2026/12/01"
+        fncFind(Of ComboBox)(frm, "cbo店舗From").Focus()        '日付でEnterを押すと進む項目（F12で隠れる）
         subFkey(frm, 12)
         Return frm
     End Function
@@ -37,6 +38,7 @@ Public Class PrintTests
         Dim frm As mFrmMT2511 = fncRun()
         subFkey(frm, 6)
         Assert.Equal("印刷が終了しました", fncPanelMsg(frm))
+        Assert.True(frm.ContainsFocus)                          '印刷後もキーが効くよう、フォーカスは画面に戻る
         Dim sw As Stopwatch = Stopwatch.StartNew()
         Do While Directory.GetFiles(strOut, "*.pdf").Length = intBefore AndAlso sw.ElapsedMilliseconds < 30000
             subPump(500)
