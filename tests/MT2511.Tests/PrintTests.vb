@@ -34,18 +34,22 @@ Public Class PrintTests
     Public Sub F6でPDFプリンターに印刷する()
         Dim strOut As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Directory.CreateDirectory(strOut)
-        Dim intBefore As Integer = Directory.GetFiles(strOut, "*.pdf").Length
+        Dim dtmStart As Date = Date.Now                          'cups-pdf は同じ名前のファイルを上書きすることがある
         Dim frm As mFrmMT2511 = fncRun()
         subFkey(frm, 6)
         Assert.Equal("印刷が終了しました", fncPanelMsg(frm))
         Assert.True(frm.ContainsFocus)                          '印刷後もキーが効くよう、フォーカスは画面に戻る
         Dim sw As Stopwatch = Stopwatch.StartNew()
-        Do While Directory.GetFiles(strOut, "*.pdf").Length = intBefore AndAlso sw.ElapsedMilliseconds < 30000
+        Do While fncNewPdfs(strOut, dtmStart) = 0 AndAlso sw.ElapsedMilliseconds < 30000
             subPump(500)
         Loop
-        Assert.Equal(intBefore + 1, Directory.GetFiles(strOut, "*.pdf").Length)
+        Assert.Equal(1, fncNewPdfs(strOut, dtmStart))
         frm.Close()
     End Sub
+
+    Private Function fncNewPdfs(strOut As String, dtmStart As Date) As Integer
+        Return Directory.GetFiles(strOut, "*.pdf").Count(Function(f) File.GetLastWriteTime(f) >= dtmStart)
+    End Function
 
     <Fact>
     Public Sub F7でPDFファイルを書き出し取消では書かない()
