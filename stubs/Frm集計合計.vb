@@ -57,7 +57,8 @@ Namespace Frm集計合計
             Catch ex As Exception
                 gblnCancel = True
             End Try
-            Close()
+            '他のモーダル画面（プレビュー等）の表示中も閉じるよう、CloseではなくDialogResultで閉じる
+            DialogResult = DialogResult.OK
         End Sub
 
         Private Function fncAggregate(ByVal dtbURIAGE As DataTable) As DataTable
