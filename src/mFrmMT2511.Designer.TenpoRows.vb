@@ -538,7 +538,7 @@ Partial Public Class mFrmMT2511
         Me.Label31.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label31.Location = New System.Drawing.Point(176, 32)
         Me.Label31.Name = "Label31"
-        Me.Label31.Size = New System.Drawing.Size(C_移動_T, 20)
+        Me.Label31.Size = New System.Drawing.Size(38, 20)
         Me.Label31.TabIndex = 375
         Me.Label31.Text = "客数"
         Me.Label31.TextAlign = System.Drawing.ContentAlignment.MiddleRight

@@ -14,9 +14,9 @@ Partial Class mFrmMT2511
         Me.lblNAME_20.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblNAME_20.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblNAME_20.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lblNAME_20.Location = New System.Drawing.Point(376, C_Left_A)
+        Me.lblNAME_20.Location = New System.Drawing.Point(376, 152)
         Me.lblNAME_20.Name = "lblNAME_20"
-        Me.lblNAME_20.Size = New System.Drawing.Size(132, C_振替区分)
+        Me.lblNAME_20.Size = New System.Drawing.Size(132, 19)
         Me.lblNAME_20.TabIndex = 342
         Me.lblNAME_20.Text = " "
         Me.lblNAME_20.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -26,9 +26,9 @@ Partial Class mFrmMT2511
         '
         Me.txtTENPO_20.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.txtTENPO_20.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txtTENPO_20.Location = New System.Drawing.Point(336, C_Left_A)
+        Me.txtTENPO_20.Location = New System.Drawing.Point(336, 152)
         Me.txtTENPO_20.Name = "txtTENPO_20"
-        Me.txtTENPO_20.Size = New System.Drawing.Size(40, C_振替区分)
+        Me.txtTENPO_20.Size = New System.Drawing.Size(40, 19)
         Me.txtTENPO_20.TabIndex = 341
         Me.txtTENPO_20.Text = " "
         Me.txtTENPO_20.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -39,7 +39,7 @@ Partial Class mFrmMT2511
         Me.txtKOSU_19.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_19.Location = New System.Drawing.Point(548, 128)
         Me.txtKOSU_19.Name = "txtKOSU_19"
-        Me.txtKOSU_19.Size = New System.Drawing.Size(46, C_振替区分)
+        Me.txtKOSU_19.Size = New System.Drawing.Size(46, 19)
         Me.txtKOSU_19.TabIndex = 340
         Me.txtKOSU_19.Text = " "
         Me.txtKOSU_19.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -54,7 +54,7 @@ Partial Class mFrmMT2511
         Me.lblNAME_19.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_19.Location = New System.Drawing.Point(376, 128)
         Me.lblNAME_19.Name = "lblNAME_19"
-        Me.lblNAME_19.Size = New System.Drawing.Size(132, C_振替区分)
+        Me.lblNAME_19.Size = New System.Drawing.Size(132, 19)
         Me.lblNAME_19.TabIndex = 339
         Me.lblNAME_19.Text = " "
         Me.lblNAME_19.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -66,7 +66,7 @@ Partial Class mFrmMT2511
         Me.txtTENPO_19.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_19.Location = New System.Drawing.Point(336, 128)
         Me.txtTENPO_19.Name = "txtTENPO_19"
-        Me.txtTENPO_19.Size = New System.Drawing.Size(40, C_振替区分)
+        Me.txtTENPO_19.Size = New System.Drawing.Size(40, 19)
         Me.txtTENPO_19.TabIndex = 338
         Me.txtTENPO_19.Text = " "
         Me.txtTENPO_19.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -77,7 +77,7 @@ Partial Class mFrmMT2511
         Me.txtKOSU_18.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_18.Location = New System.Drawing.Point(548, 104)
         Me.txtKOSU_18.Name = "txtKOSU_18"
-        Me.txtKOSU_18.Size = New System.Drawing.Size(46, C_振替区分)
+        Me.txtKOSU_18.Size = New System.Drawing.Size(46, 19)
         Me.txtKOSU_18.TabIndex = 337
         Me.txtKOSU_18.Text = " "
         Me.txtKOSU_18.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -92,7 +92,7 @@ Partial Class mFrmMT2511
         Me.lblNAME_18.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_18.Location = New System.Drawing.Point(376, 104)
         Me.lblNAME_18.Name = "lblNAME_18"
-        Me.lblNAME_18.Size = New System.Drawing.Size(132, C_振替区分)
+        Me.lblNAME_18.Size = New System.Drawing.Size(132, 19)
         Me.lblNAME_18.TabIndex = 336
         Me.lblNAME_18.Text = " "
         Me.lblNAME_18.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -104,8 +104,8 @@ Partial Class mFrmMT2511
         Me.txtTENPO_18.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_18.Location = New System.Drawing.Point(336, 104)
         Me.txtTENPO_18.Name = "txtTENPO_18"
-        Me.txtTENPO_18.Size = New System.Drawing.Size(40, C_振替区分)
-        Me.txtTENPO_18.TabIndex = C_Left_E
+        Me.txtTENPO_18.Size = New System.Drawing.Size(40, 19)
+        Me.txtTENPO_18.TabIndex = 335
         Me.txtTENPO_18.Text = " "
         Me.txtTENPO_18.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.txtTENPO_18.Visible = False
@@ -115,7 +115,7 @@ Partial Class mFrmMT2511
         Me.txtKOSU_17.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_17.Location = New System.Drawing.Point(548, 80)
         Me.txtKOSU_17.Name = "txtKOSU_17"
-        Me.txtKOSU_17.Size = New System.Drawing.Size(46, C_振替区分)
+        Me.txtKOSU_17.Size = New System.Drawing.Size(46, 19)
         Me.txtKOSU_17.TabIndex = 334
         Me.txtKOSU_17.Text = " "
         Me.txtKOSU_17.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -130,7 +130,7 @@ Partial Class mFrmMT2511
         Me.lblNAME_17.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_17.Location = New System.Drawing.Point(376, 80)
         Me.lblNAME_17.Name = "lblNAME_17"
-        Me.lblNAME_17.Size = New System.Drawing.Size(132, C_振替区分)
+        Me.lblNAME_17.Size = New System.Drawing.Size(132, 19)
         Me.lblNAME_17.TabIndex = 333
         Me.lblNAME_17.Text = " "
         Me.lblNAME_17.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -142,7 +142,7 @@ Partial Class mFrmMT2511
         Me.txtTENPO_17.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_17.Location = New System.Drawing.Point(336, 80)
         Me.txtTENPO_17.Name = "txtTENPO_17"
-        Me.txtTENPO_17.Size = New System.Drawing.Size(40, C_振替区分)
+        Me.txtTENPO_17.Size = New System.Drawing.Size(40, 19)
         Me.txtTENPO_17.TabIndex = 332
         Me.txtTENPO_17.Text = " "
         Me.txtTENPO_17.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -154,7 +154,7 @@ Partial Class mFrmMT2511
         Me.txtKOSU_16.ForeColor = System.Drawing.Color.Black
         Me.txtKOSU_16.Location = New System.Drawing.Point(548, 56)
         Me.txtKOSU_16.Name = "txtKOSU_16"
-        Me.txtKOSU_16.Size = New System.Drawing.Size(46, C_振替区分)
+        Me.txtKOSU_16.Size = New System.Drawing.Size(46, 19)
         Me.txtKOSU_16.TabIndex = 331
         Me.txtKOSU_16.Text = " "
         Me.txtKOSU_16.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -169,7 +169,7 @@ Partial Class mFrmMT2511
         Me.lblNAME_16.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblNAME_16.Location = New System.Drawing.Point(376, 56)
         Me.lblNAME_16.Name = "lblNAME_16"
-        Me.lblNAME_16.Size = New System.Drawing.Size(132, C_振替区分)
+        Me.lblNAME_16.Size = New System.Drawing.Size(132, 19)
         Me.lblNAME_16.TabIndex = 330
         Me.lblNAME_16.Text = " "
         Me.lblNAME_16.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -181,7 +181,7 @@ Partial Class mFrmMT2511
         Me.txtTENPO_16.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_16.Location = New System.Drawing.Point(336, 56)
         Me.txtTENPO_16.Name = "txtTENPO_16"
-        Me.txtTENPO_16.Size = New System.Drawing.Size(40, C_振替区分)
+        Me.txtTENPO_16.Size = New System.Drawing.Size(40, 19)
         Me.txtTENPO_16.TabIndex = 329
         Me.txtTENPO_16.Text = " "
         Me.txtTENPO_16.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -192,7 +192,7 @@ Partial Class mFrmMT2511
         Me.txtKOSU_15.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_15.Location = New System.Drawing.Point(214, 392)
         Me.txtKOSU_15.Name = "txtKOSU_15"
-        Me.txtKOSU_15.Size = New System.Drawing.Size(46, C_振替区分)
+        Me.txtKOSU_15.Size = New System.Drawing.Size(46, 19)
         Me.txtKOSU_15.TabIndex = 328
         Me.txtKOSU_15.Text = " "
         Me.txtKOSU_15.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -219,7 +219,7 @@ Partial Class mFrmMT2511
         Me.txtTENPO_15.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_15.Location = New System.Drawing.Point(2, 392)
         Me.txtTENPO_15.Name = "txtTENPO_15"
-        Me.txtTENPO_15.Size = New System.Drawing.Size(40, C_振替区分)
+        Me.txtTENPO_15.Size = New System.Drawing.Size(40, 19)
         Me.txtTENPO_15.TabIndex = 326
         Me.txtTENPO_15.Text = " "
         Me.txtTENPO_15.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -230,7 +230,7 @@ Partial Class mFrmMT2511
         Me.txtKOSU_14.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_14.Location = New System.Drawing.Point(214, 368)
         Me.txtKOSU_14.Name = "txtKOSU_14"
-        Me.txtKOSU_14.Size = New System.Drawing.Size(46, C_振替区分)
+        Me.txtKOSU_14.Size = New System.Drawing.Size(46, 19)
         Me.txtKOSU_14.TabIndex = 325
         Me.txtKOSU_14.Text = " "
         Me.txtKOSU_14.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -257,7 +257,7 @@ Partial Class mFrmMT2511
         Me.txtTENPO_14.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_14.Location = New System.Drawing.Point(2, 368)
         Me.txtTENPO_14.Name = "txtTENPO_14"
-        Me.txtTENPO_14.Size = New System.Drawing.Size(40, C_振替区分)
+        Me.txtTENPO_14.Size = New System.Drawing.Size(40, 19)
         Me.txtTENPO_14.TabIndex = 323
         Me.txtTENPO_14.Text = " "
         Me.txtTENPO_14.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -268,7 +268,7 @@ Partial Class mFrmMT2511
         Me.txtKOSU_13.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_13.Location = New System.Drawing.Point(214, 344)
         Me.txtKOSU_13.Name = "txtKOSU_13"
-        Me.txtKOSU_13.Size = New System.Drawing.Size(46, C_振替区分)
+        Me.txtKOSU_13.Size = New System.Drawing.Size(46, 19)
         Me.txtKOSU_13.TabIndex = 322
         Me.txtKOSU_13.Text = " "
         Me.txtKOSU_13.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -295,7 +295,7 @@ Partial Class mFrmMT2511
         Me.txtTENPO_13.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_13.Location = New System.Drawing.Point(2, 344)
         Me.txtTENPO_13.Name = "txtTENPO_13"
-        Me.txtTENPO_13.Size = New System.Drawing.Size(40, C_振替区分)
+        Me.txtTENPO_13.Size = New System.Drawing.Size(40, 19)
         Me.txtTENPO_13.TabIndex = 320
         Me.txtTENPO_13.Text = " "
         Me.txtTENPO_13.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -306,7 +306,7 @@ Partial Class mFrmMT2511
         Me.txtKOSU_12.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_12.Location = New System.Drawing.Point(214, 320)
         Me.txtKOSU_12.Name = "txtKOSU_12"
-        Me.txtKOSU_12.Size = New System.Drawing.Size(46, C_振替区分)
+        Me.txtKOSU_12.Size = New System.Drawing.Size(46, 19)
         Me.txtKOSU_12.TabIndex = 319
         Me.txtKOSU_12.Text = " "
         Me.txtKOSU_12.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -333,7 +333,7 @@ Partial Class mFrmMT2511
         Me.txtTENPO_12.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_12.Location = New System.Drawing.Point(2, 320)
         Me.txtTENPO_12.Name = "txtTENPO_12"
-        Me.txtTENPO_12.Size = New System.Drawing.Size(40, C_振替区分)
+        Me.txtTENPO_12.Size = New System.Drawing.Size(40, 19)
         Me.txtTENPO_12.TabIndex = 317
         Me.txtTENPO_12.Text = " "
         Me.txtTENPO_12.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -344,7 +344,7 @@ Partial Class mFrmMT2511
         Me.txtKOSU_11.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_11.Location = New System.Drawing.Point(214, 296)
         Me.txtKOSU_11.Name = "txtKOSU_11"
-        Me.txtKOSU_11.Size = New System.Drawing.Size(46, C_振替区分)
+        Me.txtKOSU_11.Size = New System.Drawing.Size(46, 19)
         Me.txtKOSU_11.TabIndex = 316
         Me.txtKOSU_11.Text = " "
         Me.txtKOSU_11.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -371,7 +371,7 @@ Partial Class mFrmMT2511
         Me.txtTENPO_11.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_11.Location = New System.Drawing.Point(2, 296)
         Me.txtTENPO_11.Name = "txtTENPO_11"
-        Me.txtTENPO_11.Size = New System.Drawing.Size(40, C_振替区分)
+        Me.txtTENPO_11.Size = New System.Drawing.Size(40, 19)
         Me.txtTENPO_11.TabIndex = 314
         Me.txtTENPO_11.Text = " "
         Me.txtTENPO_11.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -382,7 +382,7 @@ Partial Class mFrmMT2511
         Me.txtKOSU_10.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_10.Location = New System.Drawing.Point(214, 272)
         Me.txtKOSU_10.Name = "txtKOSU_10"
-        Me.txtKOSU_10.Size = New System.Drawing.Size(46, C_振替区分)
+        Me.txtKOSU_10.Size = New System.Drawing.Size(46, 19)
         Me.txtKOSU_10.TabIndex = 313
         Me.txtKOSU_10.Text = " "
         Me.txtKOSU_10.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -409,7 +409,7 @@ Partial Class mFrmMT2511
         Me.txtTENPO_10.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_10.Location = New System.Drawing.Point(2, 272)
         Me.txtTENPO_10.Name = "txtTENPO_10"
-        Me.txtTENPO_10.Size = New System.Drawing.Size(40, C_振替区分)
+        Me.txtTENPO_10.Size = New System.Drawing.Size(40, 19)
         Me.txtTENPO_10.TabIndex = 311
         Me.txtTENPO_10.Text = " "
         Me.txtTENPO_10.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -420,7 +420,7 @@ Partial Class mFrmMT2511
         Me.txtKOSU_09.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_09.Location = New System.Drawing.Point(214, 248)
         Me.txtKOSU_09.Name = "txtKOSU_09"
-        Me.txtKOSU_09.Size = New System.Drawing.Size(46, C_振替区分)
+        Me.txtKOSU_09.Size = New System.Drawing.Size(46, 19)
         Me.txtKOSU_09.TabIndex = 310
         Me.txtKOSU_09.Text = " "
         Me.txtKOSU_09.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -447,7 +447,7 @@ Partial Class mFrmMT2511
         Me.txtTENPO_09.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_09.Location = New System.Drawing.Point(2, 248)
         Me.txtTENPO_09.Name = "txtTENPO_09"
-        Me.txtTENPO_09.Size = New System.Drawing.Size(40, C_振替区分)
+        Me.txtTENPO_09.Size = New System.Drawing.Size(40, 19)
         Me.txtTENPO_09.TabIndex = 308
         Me.txtTENPO_09.Text = " "
         Me.txtTENPO_09.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -458,7 +458,7 @@ Partial Class mFrmMT2511
         Me.txtKOSU_08.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_08.Location = New System.Drawing.Point(214, 224)
         Me.txtKOSU_08.Name = "txtKOSU_08"
-        Me.txtKOSU_08.Size = New System.Drawing.Size(46, C_振替区分)
+        Me.txtKOSU_08.Size = New System.Drawing.Size(46, 19)
         Me.txtKOSU_08.TabIndex = 307
         Me.txtKOSU_08.Text = " "
         Me.txtKOSU_08.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -485,7 +485,7 @@ Partial Class mFrmMT2511
         Me.txtTENPO_08.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_08.Location = New System.Drawing.Point(2, 224)
         Me.txtTENPO_08.Name = "txtTENPO_08"
-        Me.txtTENPO_08.Size = New System.Drawing.Size(40, C_振替区分)
+        Me.txtTENPO_08.Size = New System.Drawing.Size(40, 19)
         Me.txtTENPO_08.TabIndex = 305
         Me.txtTENPO_08.Text = " "
         Me.txtTENPO_08.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -494,9 +494,9 @@ Partial Class mFrmMT2511
         'txtKOSU_07
         '
         Me.txtKOSU_07.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txtKOSU_07.Location = New System.Drawing.Point(214, C_ComboBoxWidth)
+        Me.txtKOSU_07.Location = New System.Drawing.Point(214, 200)
         Me.txtKOSU_07.Name = "txtKOSU_07"
-        Me.txtKOSU_07.Size = New System.Drawing.Size(46, C_振替区分)
+        Me.txtKOSU_07.Size = New System.Drawing.Size(46, 19)
         Me.txtKOSU_07.TabIndex = 304
         Me.txtKOSU_07.Text = " "
         Me.txtKOSU_07.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -509,7 +509,7 @@ Partial Class mFrmMT2511
         Me.lblNAME_07.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblNAME_07.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblNAME_07.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lblNAME_07.Location = New System.Drawing.Point(42, C_ComboBoxWidth)
+        Me.lblNAME_07.Location = New System.Drawing.Point(42, 200)
         Me.lblNAME_07.Name = "lblNAME_07"
         Me.lblNAME_07.Size = New System.Drawing.Size(132, 20)
         Me.lblNAME_07.TabIndex = 303
@@ -521,9 +521,9 @@ Partial Class mFrmMT2511
         '
         Me.txtTENPO_07.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.txtTENPO_07.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txtTENPO_07.Location = New System.Drawing.Point(2, C_ComboBoxWidth)
+        Me.txtTENPO_07.Location = New System.Drawing.Point(2, 200)
         Me.txtTENPO_07.Name = "txtTENPO_07"
-        Me.txtTENPO_07.Size = New System.Drawing.Size(40, C_振替区分)
+        Me.txtTENPO_07.Size = New System.Drawing.Size(40, 19)
         Me.txtTENPO_07.TabIndex = 302
         Me.txtTENPO_07.Text = " "
         Me.txtTENPO_07.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -534,7 +534,7 @@ Partial Class mFrmMT2511
         Me.txtKOSU_06.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_06.Location = New System.Drawing.Point(214, 176)
         Me.txtKOSU_06.Name = "txtKOSU_06"
-        Me.txtKOSU_06.Size = New System.Drawing.Size(46, C_振替区分)
+        Me.txtKOSU_06.Size = New System.Drawing.Size(46, 19)
         Me.txtKOSU_06.TabIndex = 301
         Me.txtKOSU_06.Text = " "
         Me.txtKOSU_06.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -561,7 +561,7 @@ Partial Class mFrmMT2511
         Me.txtTENPO_06.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_06.Location = New System.Drawing.Point(2, 176)
         Me.txtTENPO_06.Name = "txtTENPO_06"
-        Me.txtTENPO_06.Size = New System.Drawing.Size(40, C_振替区分)
+        Me.txtTENPO_06.Size = New System.Drawing.Size(40, 19)
         Me.txtTENPO_06.TabIndex = 299
         Me.txtTENPO_06.Text = " "
         Me.txtTENPO_06.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -570,9 +570,9 @@ Partial Class mFrmMT2511
         'txtKOSU_05
         '
         Me.txtKOSU_05.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txtKOSU_05.Location = New System.Drawing.Point(214, C_Left_A)
+        Me.txtKOSU_05.Location = New System.Drawing.Point(214, 152)
         Me.txtKOSU_05.Name = "txtKOSU_05"
-        Me.txtKOSU_05.Size = New System.Drawing.Size(46, C_振替区分)
+        Me.txtKOSU_05.Size = New System.Drawing.Size(46, 19)
         Me.txtKOSU_05.TabIndex = 298
         Me.txtKOSU_05.Text = " "
         Me.txtKOSU_05.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -585,7 +585,7 @@ Partial Class mFrmMT2511
         Me.lblNAME_05.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblNAME_05.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblNAME_05.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lblNAME_05.Location = New System.Drawing.Point(42, C_Left_A)
+        Me.lblNAME_05.Location = New System.Drawing.Point(42, 152)
         Me.lblNAME_05.Name = "lblNAME_05"
         Me.lblNAME_05.Size = New System.Drawing.Size(132, 20)
         Me.lblNAME_05.TabIndex = 297
@@ -597,9 +597,9 @@ Partial Class mFrmMT2511
         '
         Me.txtTENPO_05.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.txtTENPO_05.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txtTENPO_05.Location = New System.Drawing.Point(2, C_Left_A)
+        Me.txtTENPO_05.Location = New System.Drawing.Point(2, 152)
         Me.txtTENPO_05.Name = "txtTENPO_05"
-        Me.txtTENPO_05.Size = New System.Drawing.Size(40, C_振替区分)
+        Me.txtTENPO_05.Size = New System.Drawing.Size(40, 19)
         Me.txtTENPO_05.TabIndex = 296
         Me.txtTENPO_05.Text = " "
         Me.txtTENPO_05.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -610,7 +610,7 @@ Partial Class mFrmMT2511
         Me.txtKOSU_04.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_04.Location = New System.Drawing.Point(214, 128)
         Me.txtKOSU_04.Name = "txtKOSU_04"
-        Me.txtKOSU_04.Size = New System.Drawing.Size(46, C_振替区分)
+        Me.txtKOSU_04.Size = New System.Drawing.Size(46, 19)
         Me.txtKOSU_04.TabIndex = 295
         Me.txtKOSU_04.Text = " "
         Me.txtKOSU_04.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -637,7 +637,7 @@ Partial Class mFrmMT2511
         Me.txtTENPO_04.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_04.Location = New System.Drawing.Point(2, 128)
         Me.txtTENPO_04.Name = "txtTENPO_04"
-        Me.txtTENPO_04.Size = New System.Drawing.Size(40, C_振替区分)
+        Me.txtTENPO_04.Size = New System.Drawing.Size(40, 19)
         Me.txtTENPO_04.TabIndex = 293
         Me.txtTENPO_04.Text = " "
         Me.txtTENPO_04.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -648,7 +648,7 @@ Partial Class mFrmMT2511
         Me.txtKOSU_03.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_03.Location = New System.Drawing.Point(214, 104)
         Me.txtKOSU_03.Name = "txtKOSU_03"
-        Me.txtKOSU_03.Size = New System.Drawing.Size(46, C_振替区分)
+        Me.txtKOSU_03.Size = New System.Drawing.Size(46, 19)
         Me.txtKOSU_03.TabIndex = 292
         Me.txtKOSU_03.Text = " "
         Me.txtKOSU_03.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -675,7 +675,7 @@ Partial Class mFrmMT2511
         Me.txtTENPO_03.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_03.Location = New System.Drawing.Point(2, 104)
         Me.txtTENPO_03.Name = "txtTENPO_03"
-        Me.txtTENPO_03.Size = New System.Drawing.Size(40, C_振替区分)
+        Me.txtTENPO_03.Size = New System.Drawing.Size(40, 19)
         Me.txtTENPO_03.TabIndex = 290
         Me.txtTENPO_03.Text = " "
         Me.txtTENPO_03.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -686,7 +686,7 @@ Partial Class mFrmMT2511
         Me.txtKOSU_02.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_02.Location = New System.Drawing.Point(214, 80)
         Me.txtKOSU_02.Name = "txtKOSU_02"
-        Me.txtKOSU_02.Size = New System.Drawing.Size(46, C_振替区分)
+        Me.txtKOSU_02.Size = New System.Drawing.Size(46, 19)
         Me.txtKOSU_02.TabIndex = 289
         Me.txtKOSU_02.Text = " "
         Me.txtKOSU_02.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -713,7 +713,7 @@ Partial Class mFrmMT2511
         Me.txtTENPO_02.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtTENPO_02.Location = New System.Drawing.Point(2, 80)
         Me.txtTENPO_02.Name = "txtTENPO_02"
-        Me.txtTENPO_02.Size = New System.Drawing.Size(40, C_振替区分)
+        Me.txtTENPO_02.Size = New System.Drawing.Size(40, 19)
         Me.txtTENPO_02.TabIndex = 287
         Me.txtTENPO_02.Text = " "
         Me.txtTENPO_02.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -724,7 +724,7 @@ Partial Class mFrmMT2511
         Me.txtKOSU_01.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKOSU_01.Location = New System.Drawing.Point(214, 56)
         Me.txtKOSU_01.Name = "txtKOSU_01"
-        Me.txtKOSU_01.Size = New System.Drawing.Size(46, C_振替区分)
+        Me.txtKOSU_01.Size = New System.Drawing.Size(46, 19)
         Me.txtKOSU_01.TabIndex = 286
         Me.txtKOSU_01.Text = "912,345"
         Me.txtKOSU_01.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -752,7 +752,7 @@ Partial Class mFrmMT2511
         Me.txtTENPO_01.ForeColor = System.Drawing.Color.Black
         Me.txtTENPO_01.Location = New System.Drawing.Point(2, 56)
         Me.txtTENPO_01.Name = "txtTENPO_01"
-        Me.txtTENPO_01.Size = New System.Drawing.Size(40, C_振替区分)
+        Me.txtTENPO_01.Size = New System.Drawing.Size(40, 19)
         Me.txtTENPO_01.TabIndex = 0
         Me.txtTENPO_01.Text = "12345"
         Me.txtTENPO_01.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -765,7 +765,7 @@ Partial Class mFrmMT2511
         Me.lbl日付.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl日付.Location = New System.Drawing.Point(44, 48)
         Me.lbl日付.Name = "lbl日付"
-        Me.lbl日付.Size = New System.Drawing.Size(142, C_ダミー1)
+        Me.lbl日付.Size = New System.Drawing.Size(142, 28)
         Me.lbl日付.TabIndex = 329
         Me.lbl日付.Tag = "3"
         Me.lbl日付.Text = "日付:"
@@ -795,7 +795,7 @@ Partial Class mFrmMT2511
         Me.txt日付From.NnsOnlyChar = ""
         Me.txt日付From.NnsSelAll = True
         Me.txt日付From.Nnsﾏｲﾅｽ = False
-        Me.txt日付From.Size = New System.Drawing.Size(175, C_ダミー1)
+        Me.txt日付From.Size = New System.Drawing.Size(175, 28)
         Me.txt日付From.TabIndex = 327
         Me.txt日付From.Tag = "5"
         Me.txt日付From.Text = "12345678901234"
@@ -817,7 +817,7 @@ Partial Class mFrmMT2511
         Me.lbl時間.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl時間.Location = New System.Drawing.Point(46, 78)
         Me.lbl時間.Name = "lbl時間"
-        Me.lbl時間.Size = New System.Drawing.Size(142, C_ダミー1)
+        Me.lbl時間.Size = New System.Drawing.Size(142, 28)
         Me.lbl時間.TabIndex = 331
         Me.lbl時間.Tag = "3"
         Me.lbl時間.Text = "日付:"
@@ -847,7 +847,7 @@ Partial Class mFrmMT2511
         Me.txt時間From.NnsOnlyChar = ""
         Me.txt時間From.NnsSelAll = True
         Me.txt時間From.Nnsﾏｲﾅｽ = False
-        Me.txt時間From.Size = New System.Drawing.Size(175, C_ダミー1)
+        Me.txt時間From.Size = New System.Drawing.Size(175, 28)
         Me.txt時間From.TabIndex = 330
         Me.txt時間From.Tag = "5"
         Me.txt時間From.Text = "12345678901234"

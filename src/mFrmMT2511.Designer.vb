@@ -272,7 +272,7 @@ Partial Class mFrmMT2511
         Me.lbl店舗.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl店舗.Location = New System.Drawing.Point(12, 114)
         Me.lbl店舗.Name = "lbl店舗"
-        Me.lbl店舗.Size = New System.Drawing.Size(150, C_ダミー1)
+        Me.lbl店舗.Size = New System.Drawing.Size(150, 28)
         Me.lbl店舗.TabIndex = 0
         Me.lbl店舗.Text = "店舗:"
         Me.lbl店舗.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -300,7 +300,7 @@ Partial Class mFrmMT2511
         Me.lbl処理区分.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl処理区分.Location = New System.Drawing.Point(4, 60)
         Me.lbl処理区分.Name = "lbl処理区分"
-        Me.lbl処理区分.Size = New System.Drawing.Size(253, C_ダミー1)
+        Me.lbl処理区分.Size = New System.Drawing.Size(253, 28)
         Me.lbl処理区分.TabIndex = 0
         Me.lbl処理区分.TextAlign = System.Drawing.ContentAlignment.BottomLeft
         '
@@ -327,7 +327,7 @@ Partial Class mFrmMT2511
         Me.txt店舗From.NnsOnlyChar = ""
         Me.txt店舗From.NnsSelAll = True
         Me.txt店舗From.Nnsﾏｲﾅｽ = False
-        Me.txt店舗From.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt店舗From.Size = New System.Drawing.Size(183, 28)
         Me.txt店舗From.TabIndex = 4
         Me.txt店舗From.Tag = "5"
         Me.txt店舗From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -356,7 +356,7 @@ Partial Class mFrmMT2511
         Me.txt店舗To.NnsOnlyChar = ""
         Me.txt店舗To.NnsSelAll = True
         Me.txt店舗To.Nnsﾏｲﾅｽ = False
-        Me.txt店舗To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt店舗To.Size = New System.Drawing.Size(183, 28)
         Me.txt店舗To.TabIndex = 76
         Me.txt店舗To.Tag = "6"
         Me.txt店舗To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -370,7 +370,7 @@ Partial Class mFrmMT2511
         Me.lbl店舗から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl店舗から.Location = New System.Drawing.Point(436, 109)
         Me.lbl店舗から.Name = "lbl店舗から"
-        Me.lbl店舗から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lbl店舗から.Size = New System.Drawing.Size(30, 28)
         Me.lbl店舗から.TabIndex = 87
         Me.lbl店舗から.Text = "～"
         Me.lbl店舗から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -384,9 +384,9 @@ Partial Class mFrmMT2511
         Me.lbl店舗NmFrom.Enabled = False
         Me.lbl店舗NmFrom.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl店舗NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lbl店舗NmFrom.Location = New System.Drawing.Point(168, C_CalendarWidth)
+        Me.lbl店舗NmFrom.Location = New System.Drawing.Point(168, 136)
         Me.lbl店舗NmFrom.Name = "lbl店舗NmFrom"
-        Me.lbl店舗NmFrom.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lbl店舗NmFrom.Size = New System.Drawing.Size(202, 28)
         Me.lbl店舗NmFrom.TabIndex = 150
         Me.lbl店舗NmFrom.Text = "test1"
         Me.lbl店舗NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -400,9 +400,9 @@ Partial Class mFrmMT2511
         Me.lbl店舗NmTo.Enabled = False
         Me.lbl店舗NmTo.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl店舗NmTo.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lbl店舗NmTo.Location = New System.Drawing.Point(524, C_CalendarWidth)
+        Me.lbl店舗NmTo.Location = New System.Drawing.Point(524, 136)
         Me.lbl店舗NmTo.Name = "lbl店舗NmTo"
-        Me.lbl店舗NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lbl店舗NmTo.Size = New System.Drawing.Size(202, 28)
         Me.lbl店舗NmTo.TabIndex = 160
         Me.lbl店舗NmTo.Text = "test1"
         Me.lbl店舗NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -415,7 +415,7 @@ Partial Class mFrmMT2511
         Me.lbl店舗Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl店舗Note.Location = New System.Drawing.Point(168, 133)
         Me.lbl店舗Note.Name = "lbl店舗Note"
-        Me.lbl店舗Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl店舗Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl店舗Note.TabIndex = 170
         Me.lbl店舗Note.Text = "note"
         Me.lbl店舗Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -431,7 +431,7 @@ Partial Class mFrmMT2511
         Me.cbo店舗To.IntegralHeight = False
         Me.cbo店舗To.Location = New System.Drawing.Point(700, 104)
         Me.cbo店舗To.Name = "cbo店舗To"
-        Me.cbo店舗To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo店舗To.Size = New System.Drawing.Size(20, 28)
         Me.cbo店舗To.TabIndex = 283
         Me.cbo店舗To.Visible = False
         '
@@ -445,7 +445,7 @@ Partial Class mFrmMT2511
         Me.cbo店舗From.IntegralHeight = False
         Me.cbo店舗From.Location = New System.Drawing.Point(352, 108)
         Me.cbo店舗From.Name = "cbo店舗From"
-        Me.cbo店舗From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo店舗From.Size = New System.Drawing.Size(20, 28)
         Me.cbo店舗From.TabIndex = 270
         Me.cbo店舗From.Visible = False
         '
@@ -719,7 +719,7 @@ Partial Class mFrmMT2511
         Me.Label9.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label9.Location = New System.Drawing.Point(844, 32)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(C_移動_T, 20)
+        Me.Label9.Size = New System.Drawing.Size(38, 20)
         Me.Label9.TabIndex = 522
         Me.Label9.Text = "客数"
         Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -759,7 +759,7 @@ Partial Class mFrmMT2511
         Me.Label5.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label5.Location = New System.Drawing.Point(510, 32)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(C_移動_T, 20)
+        Me.Label5.Size = New System.Drawing.Size(38, 20)
         Me.Label5.TabIndex = 518
         Me.Label5.Text = "客数"
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -799,7 +799,7 @@ Partial Class mFrmMT2511
         Me.TxtKINGAKU_30.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.TxtKINGAKU_30.Location = New System.Drawing.Point(594, 392)
         Me.TxtKINGAKU_30.Name = "TxtKINGAKU_30"
-        Me.TxtKINGAKU_30.Size = New System.Drawing.Size(72, C_振替区分)
+        Me.TxtKINGAKU_30.Size = New System.Drawing.Size(72, 19)
         Me.TxtKINGAKU_30.TabIndex = 514
         Me.TxtKINGAKU_30.Text = " "
         Me.TxtKINGAKU_30.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -810,7 +810,7 @@ Partial Class mFrmMT2511
         Me.TxtKINGAKU_29.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.TxtKINGAKU_29.Location = New System.Drawing.Point(594, 368)
         Me.TxtKINGAKU_29.Name = "TxtKINGAKU_29"
-        Me.TxtKINGAKU_29.Size = New System.Drawing.Size(72, C_振替区分)
+        Me.TxtKINGAKU_29.Size = New System.Drawing.Size(72, 19)
         Me.TxtKINGAKU_29.TabIndex = 513
         Me.TxtKINGAKU_29.Text = " "
         Me.TxtKINGAKU_29.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -821,7 +821,7 @@ Partial Class mFrmMT2511
         Me.TxtKINGAKU_28.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.TxtKINGAKU_28.Location = New System.Drawing.Point(594, 344)
         Me.TxtKINGAKU_28.Name = "TxtKINGAKU_28"
-        Me.TxtKINGAKU_28.Size = New System.Drawing.Size(72, C_振替区分)
+        Me.TxtKINGAKU_28.Size = New System.Drawing.Size(72, 19)
         Me.TxtKINGAKU_28.TabIndex = 512
         Me.TxtKINGAKU_28.Text = " "
         Me.TxtKINGAKU_28.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -832,7 +832,7 @@ Partial Class mFrmMT2511
         Me.TxtKINGAKU_27.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.TxtKINGAKU_27.Location = New System.Drawing.Point(594, 320)
         Me.TxtKINGAKU_27.Name = "TxtKINGAKU_27"
-        Me.TxtKINGAKU_27.Size = New System.Drawing.Size(72, C_振替区分)
+        Me.TxtKINGAKU_27.Size = New System.Drawing.Size(72, 19)
         Me.TxtKINGAKU_27.TabIndex = 511
         Me.TxtKINGAKU_27.Text = " "
         Me.TxtKINGAKU_27.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -843,7 +843,7 @@ Partial Class mFrmMT2511
         Me.TxtKINGAKU_26.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.TxtKINGAKU_26.Location = New System.Drawing.Point(594, 296)
         Me.TxtKINGAKU_26.Name = "TxtKINGAKU_26"
-        Me.TxtKINGAKU_26.Size = New System.Drawing.Size(72, C_振替区分)
+        Me.TxtKINGAKU_26.Size = New System.Drawing.Size(72, 19)
         Me.TxtKINGAKU_26.TabIndex = 510
         Me.TxtKINGAKU_26.Text = " "
         Me.TxtKINGAKU_26.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -854,7 +854,7 @@ Partial Class mFrmMT2511
         Me.TxtKINGAKU_25.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.TxtKINGAKU_25.Location = New System.Drawing.Point(594, 272)
         Me.TxtKINGAKU_25.Name = "TxtKINGAKU_25"
-        Me.TxtKINGAKU_25.Size = New System.Drawing.Size(72, C_振替区分)
+        Me.TxtKINGAKU_25.Size = New System.Drawing.Size(72, 19)
         Me.TxtKINGAKU_25.TabIndex = 509
         Me.TxtKINGAKU_25.Text = " "
         Me.TxtKINGAKU_25.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -865,7 +865,7 @@ Partial Class mFrmMT2511
         Me.TxtKINGAKU_24.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.TxtKINGAKU_24.Location = New System.Drawing.Point(594, 248)
         Me.TxtKINGAKU_24.Name = "TxtKINGAKU_24"
-        Me.TxtKINGAKU_24.Size = New System.Drawing.Size(72, C_振替区分)
+        Me.TxtKINGAKU_24.Size = New System.Drawing.Size(72, 19)
         Me.TxtKINGAKU_24.TabIndex = 508
         Me.TxtKINGAKU_24.Text = " "
         Me.TxtKINGAKU_24.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -876,7 +876,7 @@ Partial Class mFrmMT2511
         Me.TxtKINGAKU_23.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.TxtKINGAKU_23.Location = New System.Drawing.Point(594, 224)
         Me.TxtKINGAKU_23.Name = "TxtKINGAKU_23"
-        Me.TxtKINGAKU_23.Size = New System.Drawing.Size(72, C_振替区分)
+        Me.TxtKINGAKU_23.Size = New System.Drawing.Size(72, 19)
         Me.TxtKINGAKU_23.TabIndex = 507
         Me.TxtKINGAKU_23.Text = " "
         Me.TxtKINGAKU_23.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -885,9 +885,9 @@ Partial Class mFrmMT2511
         'TxtKINGAKU_22
         '
         Me.TxtKINGAKU_22.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.TxtKINGAKU_22.Location = New System.Drawing.Point(594, C_ComboBoxWidth)
+        Me.TxtKINGAKU_22.Location = New System.Drawing.Point(594, 200)
         Me.TxtKINGAKU_22.Name = "TxtKINGAKU_22"
-        Me.TxtKINGAKU_22.Size = New System.Drawing.Size(72, C_振替区分)
+        Me.TxtKINGAKU_22.Size = New System.Drawing.Size(72, 19)
         Me.TxtKINGAKU_22.TabIndex = 506
         Me.TxtKINGAKU_22.Text = " "
         Me.TxtKINGAKU_22.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
