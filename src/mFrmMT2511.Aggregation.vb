@@ -10,8 +10,7 @@ Partial Public Class mFrmMT2511
         intKmk = intI
 
         ' strData must hold at least 19 fields, and index 0 is not read. Numeric members take
-        ' their values by implicit conversion from text. The named constants serve here only as
-        ' positions 10, 11, 14, 15 and 18.
+        ' their values by implicit conversion from text.
         gudt項目Data(intKmk).mstrName = strData(1)
         gudt項目Data(intKmk).mintFlag = strData(2)
         gudt項目Data(intKmk).mintKey = strData(3)
@@ -23,15 +22,15 @@ Partial Public Class mFrmMT2511
         gudt項目Data(intKmk).mintHome = strData(8)
         gudt項目Data(intKmk).mintOrder = strData(9)
 
-        gudt項目Data(intKmk).mintNoteFlag = strData(C_商品)
-        gudt項目Data(intKmk).mstrNoteContents = strData(C_担当)
+        gudt項目Data(intKmk).mintNoteFlag = strData(10)
+        gudt項目Data(intKmk).mstrNoteContents = strData(11)
         gudt項目Data(intKmk).mintToTxtFlag = strData(12)
         gudt項目Data(intKmk).mlngInitFrom = strData(13)
-        gudt項目Data(intKmk).mlngInitTo = strData(C_酒級)
-        gudt項目Data(intKmk).mintNnsMaxByte = strData(C_レジ番号)
+        gudt項目Data(intKmk).mlngInitTo = strData(14)
+        gudt項目Data(intKmk).mintNnsMaxByte = strData(15)
         gudt項目Data(intKmk).mintCopyFlag = strData(16)
         gudt項目Data(intKmk).mstrMemo1 = strData(17)
-        gudt項目Data(intKmk).mstrMemo2 = strData(C_区分)
+        gudt項目Data(intKmk).mstrMemo2 = strData(18)
     End Sub
 
     Private Sub FrmMT2511_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

@@ -151,9 +151,9 @@ Partial Public Class mFrmMT2511
         CntFP.mcntFPcolBColor(17) = Color.LightGray
         CntFP.mcntFPcolFColor(17) = Color.Black
 
-        ' Copies enable flags 1 through C_年月 into Fkey. It must run after every mcntFPintF_FUNC
+        ' Copies enable flags 1 through 24 into Fkey. It must run after every mcntFPintF_FUNC
         ' assignment above, or Fkey misses later changes.
-        For i = 1 To C_年月
+        For i = 1 To 24
             Fkey(i) = CntFP.mcntFPintF_FUNC(i)
         Next
 

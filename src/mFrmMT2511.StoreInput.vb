@@ -38,7 +38,7 @@ Partial Public Class mFrmMT2511
         intMustFlg = 0
 
         '2015/10/16 No.0251(出力指示簿) INSERT START
-        If intHome = 4 Or intHome = C_商品 Or intHome = C_区分 Or intHome = 20 Or intHome = C_ダミー1 Then
+        If intHome = 4 Or intHome = 10 Or intHome = 18 Or intHome = 20 Or intHome = 28 Then
             '2015/10/16 No.0251(出力指示簿) INSERT END
             If gudt項目Data(3).mintFlag = 1 Then '店舗コードFrom_Toが使用区分だっら
                 If gudt項目Data(3).mintToTxtFlag = 1 Then '店舗コードFrom_Toが２テキストの時
@@ -493,7 +493,7 @@ CHECK:
         'ドロップダウンの時はテキストボックスの3倍程度ひろくする
         cbo店舗From.SetBounds(C_ComboBoxX_From, gudt項目Data(3).mintPosY + 6, C_ComboBoxWidth, 20)
         'マックスドロップダウンアイテム数設定デフォルトは8項目まで
-        cbo店舗From.MaxDropDownItems = C_商品
+        cbo店舗From.MaxDropDownItems = 10
 
 
     End Sub
@@ -513,7 +513,7 @@ CHECK:
         'ドロップダウンの時はテキストボックスの3倍程度ひろくする
         cbo店舗To.SetBounds(C_ComboBoxX_To, gudt項目Data(3).mintPosY + 6, C_ComboBoxWidth, 20)
         'マックスドロップダウンアイテム数設定デフォルトは8項目まで
-        cbo店舗To.MaxDropDownItems = C_商品
+        cbo店舗To.MaxDropDownItems = 10
 
 
     End Sub
