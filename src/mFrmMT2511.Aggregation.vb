@@ -306,9 +306,9 @@ Partial Public Class mFrmMT2511
                 blnFirstSyori = False
 
                 '実行可能なメニュー(Fkey)を設定する
-                Fkey(5) = True
-                Fkey(6) = True
-                Fkey(7) = True
+                Fkey(F印刷) = True
+                Fkey(F即印刷) = True
+                Fkey(FＰＤＦ) = True
 
                 'Fキーメニューの活性化・非活性化
                 subFkey_Function()
@@ -709,7 +709,7 @@ Partial Public Class mFrmMT2511
             ' On mouse press, F1, F3 and F13 turn off the exit check of the focused store field
             ' (Tag 5 or 6), so leaving it by a cancel key does not run its validation. The cancel
             ' flag is raised only while an error is pending and mblnFButton_On is False.
-            If intI = 1 Or intI = 3 Or intI = 13 Then           '//CancelボタンのF1 F3 F13か？
+            If intI = F終了 Or intI = F中止 Or intI = F担当 Then           '//CancelボタンのF1 F3 F13か？
                 If gintIni処理店舗 = 99999 Then
                     Select Case CInt(Me.ActiveControl.Tag)
                         Case 5
@@ -748,18 +748,18 @@ Partial Public Class mFrmMT2511
         End With
 
         Select Case e
-            Case 1
+            Case F終了
                 Me.Close()                                                  '//終了
-            Case 3                                                          '//初期化
+            Case F中止                                                          '//初期化
                 Call sub画面初期化()                                        '//変数等のセット
-            Case 5                                                          '//ＰＲＶ
+            Case F印刷                                                          '//ＰＲＶ
                 Call subScreenImage_Get()                                   '画面メモリコピー
                 gintPrintType = 1                                           '//一覧表
 
                 frmPrint.ShowDialog()                                       '//フォーム表示
                 frmPrint.Dispose()
                 frmPrint = Nothing
-            Case 6
+            Case F即印刷
                 With gobjCommDB
                     If .FncGET_MSG(24, 24) = True Then
                         CntFP.mcntFPstrMsg = .mstrMsg_1
@@ -781,7 +781,7 @@ Partial Public Class mFrmMT2511
                 End With
                 CntFP.cntsubFP_Disp(5)                                      ' 処理中・・・
                 CntFP.Refresh()
-            Case 7
+            Case FＰＤＦ
                 ' The PDF file is chosen first. The print form opens only when subPDFFile_Out
                 ' returns 0; any other status leaves only the message it set.
                 If subPDFFile_Out() = 0 Then
@@ -807,7 +807,7 @@ Partial Public Class mFrmMT2511
 
                 CntFP.cntsubFP_Disp(5)                                      '//終更新
                 CntFP.Refresh()
-            Case 12
+            Case F実行
                 If mblnERR_On = True Then                                   '//エラーがある場合
                     ' ERROR!!処理中止                                       '//メッセージ出力
                     With gobjCommDB
@@ -829,10 +829,10 @@ Partial Public Class mFrmMT2511
                     blnSyoriGo = True
                 End If
 
-            Case 13
+            Case F担当
                 mblnChk_Cancel = True                                       'Cancel Fkey Dounn Buttonカチェック
                 subHome_Key_Down(0)
-            Case 17
+            Case F設定
                 frmConst = New FrmMT2511_設定
 
                 frmConst.Enabled = True

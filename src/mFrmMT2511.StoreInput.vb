@@ -696,14 +696,14 @@ CHECK:
         blnFirstSyori = True    '2002.3.11
 
         ' These flags take effect only when subFkey_Function runs below.
-        Fkey(1) = True   '項目の初期設定以外は使用可にする
-        Fkey(3) = True
-        Fkey(5) = False  '前ﾍﾟｰｼﾞ
-        Fkey(6) = False  '次ﾍﾟｰｼﾞ
-        Fkey(7) = False  '取消
-        Fkey(8) = False   '印刷
-        Fkey(13) = True
-        Fkey(17) = True
+        Fkey(F終了) = True   '項目の初期設定以外は使用可にする
+        Fkey(F中止) = True
+        Fkey(F印刷) = False
+        Fkey(F即印刷) = False
+        Fkey(FＰＤＦ) = False
+        Fkey(FＣＳＶ) = False
+        Fkey(F担当) = True
+        Fkey(F設定) = True
 
         Call subFkey_Function()
 
