@@ -113,7 +113,7 @@ Partial Public Class mFrmMT2511
                         Me.txt店舗From.Left = gudt項目Data(j).mintPosX + C_Left_A                      '始点X座標
                         ' Places the range separator at X+355, between the From box (X+152) and
                         ' the To box (X+387).
-                        Me.lbl店舗から.Left = gudt項目Data(j).mintPosX + (C_Left_A + 203)  '始点X座標
+                        Me.lbl店舗から.Left = gudt項目Data(j).mintPosX + C_Left_B  '始点X座標
                         Me.txt店舗To.Left = gudt項目Data(j).mintPosX + C_Left_C                      '終点X座標
 
                         Me.lbl店舗.Top = gudt項目Data(j).mintPosY + 6

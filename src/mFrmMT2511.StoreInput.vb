@@ -491,7 +491,7 @@ CHECK:
     '-------------------------------------------------------------------------------
     Private Sub cbo店舗From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗From.DropDown
         'ドロップダウンの時はテキストボックスの3倍程度ひろくする
-        cbo店舗From.SetBounds(C_ComboBoxX_From, gudt項目Data(3).mintPosY + 6, C_ComboBoxWidth, 20)
+        cbo店舗From.SetBounds(C_ComboBoxX_From, gudt項目Data(3).mintPosY + 6, C_ComboBoxWidth, C_ComboBoxHeight)
         'マックスドロップダウンアイテム数設定デフォルトは8項目まで
         cbo店舗From.MaxDropDownItems = 10
 
@@ -511,7 +511,7 @@ CHECK:
     '-------------------------------------------------------------------------------
     Private Sub cbo店舗To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗To.DropDown
         'ドロップダウンの時はテキストボックスの3倍程度ひろくする
-        cbo店舗To.SetBounds(C_ComboBoxX_To, gudt項目Data(3).mintPosY + 6, C_ComboBoxWidth, 20)
+        cbo店舗To.SetBounds(C_ComboBoxX_To, gudt項目Data(3).mintPosY + 6, C_ComboBoxWidth, C_ComboBoxHeight)
         'マックスドロップダウンアイテム数設定デフォルトは8項目まで
         cbo店舗To.MaxDropDownItems = 10
 
@@ -532,7 +532,7 @@ CHECK:
     Private Sub cbo店舗From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗From.DropDownClosed
 
         ' The closed width of 20 leaves only the arrow button visible.
-        cbo店舗From.SetBounds(355, gudt項目Data(3).mintPosY + 6, 20, 20)
+        cbo店舗From.SetBounds(C_ComboBoxX_From_Min, gudt項目Data(3).mintPosY + 6, C_ComboBoxWidth_Min, C_ComboBoxHeight)
         cbo店舗From.Refresh()
         txt店舗To.Focus()
 
@@ -551,7 +551,7 @@ CHECK:
     '-------------------------------------------------------------------------------
     Private Sub cbo店舗To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗To.DropDownClosed
 
-        cbo店舗To.SetBounds(C_ComboBoxX_To_Min, gudt項目Data(3).mintPosY + 6, 20, 20)
+        cbo店舗To.SetBounds(C_ComboBoxX_To_Min, gudt項目Data(3).mintPosY + 6, C_ComboBoxWidth_Min, C_ComboBoxHeight)
         cbo店舗To.Refresh()
         txt店舗To.Focus()
 
