@@ -4,11 +4,7 @@ Option Explicit On
 Partial Public Class mFrmMT2511
     Inherits System.Windows.Forms.Form
 
-    Private Sub sub各項目定義変換処理(ByVal strData() As String, ByVal intI As Integer)
-        Dim intKmk As Integer
-
-        intKmk = intI
-
+    Private Sub sub各項目定義変換処理(ByVal strData() As String, ByVal intKmk As Integer)
         ' strData must hold at least 19 fields, and index 0 is not read. Numeric members take
         ' their values by implicit conversion from text.
         gudt項目Data(intKmk).mstrName = strData(1)
@@ -95,7 +91,6 @@ Partial Public Class mFrmMT2511
         gobjCommDB.mstrCSV_Write_Filter_Chk = ".PDF"
 
         gobjCommDB.pfcCSV_Write_Main()
-        Dim strFileName As String = gobjCommDB.mstrCSV_Write_File_Name      '作成したファイル名
         subPDFFile_Out = gobjCommDB.mintCSV_Write_Status
 
         ' The header lists 0 as done, 1 as no data and -1 as error. Each status only selects which

@@ -51,17 +51,16 @@ Partial Public Class mFrmMT2511
     '戻り説明  :
     '*********************************************************************
     Private Sub sub画面項目セット処理()
-        Dim i, j As Integer
+        Dim j As Integer
 
         ' Row 0 holds only the report header title, so field placement starts at row 1.
         gHeaderTitle = RTrim(gudt項目Data(0).mstrMemo1)
 
         ' "/" yields a Double, and the limit is rounded to Integer with banker's rounding: 6 gives
-        ' 3, 5 (2.5) gives 2, 7 (3.5) gives 4. Row j always equals group i.
-        For i = 1 To (mintMax_項目 / 2)
-            j = i
-            ' Groups above 3 fall through with no layout.
-            Select Case i
+        ' 3, 5 (2.5) gives 2, 7 (3.5) gives 4.
+        For j = 1 To (mintMax_項目 / 2)
+            ' Rows above 3 fall through with no layout.
+            Select Case j
                 Case 1
                     If gudt項目Data(j).mintFlag = 1 Then
 
