@@ -438,7 +438,7 @@ Partial Public Class mFrmMT2511
     End Sub
 
 
-    Private Sub Label13_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblNAME_33.Click
+    Private Sub lblNAME_33_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblNAME_33.Click
 
     End Sub
 

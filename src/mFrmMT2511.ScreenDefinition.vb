@@ -249,10 +249,10 @@ Partial Public Class mFrmMT2511
     Private Sub subFkey_Function()
         Dim intCnt1 As Integer
         For intCnt1 = 1 To 24
-            cntFP.mcntFPintF_FUNC(intCnt1) = fKey(intCnt1)
+            CntFP.mcntFPintF_FUNC(intCnt1) = Fkey(intCnt1)
         Next
         ' The function-key panel is shown only after every entry has been copied in.
-        cntFP.cntsubFP_Disp(1)
+        CntFP.cntsubFP_Disp(1)
     End Sub
 
     Private Sub subTextBox_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
