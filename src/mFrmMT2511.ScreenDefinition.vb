@@ -298,7 +298,7 @@ Partial Public Class mFrmMT2511
                     Call MsgBox(.mstrMsg_1)
                 End If
             End With
-            ' On the failure path the reader may already have been closed at 281. Closing a
+            ' On the failure path the reader may already have been closed in the Try. Closing a
             ' StreamReader a second time has no effect.
             If sr IsNot Nothing Then sr.Close()
             Me.Close()
